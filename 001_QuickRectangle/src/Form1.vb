@@ -62,7 +62,12 @@ Public Class Form1
             getValues = 0
             Exit Function
         End Try
-        Call writefile()
+        Try
+            Call writefile()
+        Catch e As Exception
+            MsgBox(e.Message, 48, " Error")
+            Return 0
+        End Try
         Return 1
     End Function
     Private Function writefile()
@@ -103,6 +108,7 @@ Public Class Form1
             Loop
             sr.Close()
         Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
             fLine = "C:\wincnc\Wizard.tap"
         End Try
     End Sub

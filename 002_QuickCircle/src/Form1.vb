@@ -15,6 +15,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Try
             sr = New System.IO.StreamReader("c:\wincnc\wizard.ini")
+            fLine = "C:\wincnc\Wizard.tap"
             While sr.Peek() >= 0
                 fLine = sr.ReadLine()
                 If InStr(fLine, "wizard") <> 0 Then
@@ -30,6 +31,7 @@ Public Class Form1
             End While
             sr.Close()
         Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
             fLine = "C:\wincnc\Wizard.tap"
         End Try
 
@@ -50,7 +52,12 @@ Public Class Form1
             Return 0
 
         End Try
-        writefile()
+        Try
+            writefile()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, " Error")
+            Return 0
+        End Try
         Return 1
 
     End Function
