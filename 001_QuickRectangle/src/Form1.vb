@@ -58,14 +58,14 @@ Public Class Form1
             recVals.w = recVals.w + recVals.cd + recVals.xs
         Catch e As Exception
             ' On any bad entry nothing is written and the form stays open.
-            MsgBox("All text boxes need valid values", 48, " Error")
+            MsgBox("All text boxes need valid values", MsgBoxStyle.Exclamation, " Error")
             getValues = 0
             Exit Function
         End Try
         Try
             Call writefile()
         Catch e As Exception
-            MsgBox(e.Message, 48, " Error")
+            MsgBox(e.Message, MsgBoxStyle.Exclamation, " Error")
             Return 0
         End Try
         Return 1
