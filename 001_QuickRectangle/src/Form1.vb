@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports System.Windows.Forms
-Imports System.Windows.Forms.AxHost
 Imports System.IO
 
 Public Class VALUES
