@@ -24,8 +24,7 @@ Public Class Form1
 
     <STAThread()> _
     Public Shared Sub Main()
-        Dim Form1 As New Form1
-        System.Windows.Forms.Application.Run(Form1)
+        System.Windows.Forms.Application.Run(New Form1)
     End Sub
 
     'Required for Windows Form Designer support
