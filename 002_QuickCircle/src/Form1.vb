@@ -67,10 +67,10 @@ Public Class Form1
         sw = New System.IO.StreamWriter(fLine)
 
         sw.WriteLine("G53")
-        sw.WriteLine("G0 X" + CStr(vals.x) + " " + "Y" + CStr(vals.y))
+        sw.WriteLine("G0 X" + CStr(vals.x) + " Y" + CStr(vals.y))
         sw.WriteLine("G1 Z0")
         ' The end point equals the start point, so G3 cuts a full counterclockwise circle.
-        sw.WriteLine("G3 X" + CStr(vals.x) + " " + "Y" + CStr(vals.y) + "I0 J" + CStr(vals.rad))
+        sw.WriteLine("G3 X" + CStr(vals.x) + " Y" + CStr(vals.y) + "I0 J" + CStr(vals.rad))
 
         sw.Close()
 
